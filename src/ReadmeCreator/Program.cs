@@ -42,7 +42,7 @@ namespace ReadmeCreator
                 string projectName = Path.GetFileName(projectPath);
                 stringBuilder = stringBuilder.AppendLine(_projectHeader + projectName);
                 string[] builds = Directory.GetDirectories(projectPath);
-                if (builds.Length == 0)
+                if (builds.Length == 0 || GetLastBuild(builds) == null)
                 {
                     stringBuilder = stringBuilder.AppendLine("There is no builds for this project.");
                 }
@@ -79,7 +79,8 @@ namespace ReadmeCreator
         /// <summary>
         /// Picks the build folder whose name parses as the largest positive integer; non-numeric
         /// names are skipped, and on equal numbers the first one found is kept. For builds "3",
-        /// "12" and "tmp" it returns "12", compared as numbers rather than text.
+        /// "12" and "tmp" it returns "12", compared as numbers rather than text. Returns null when
+        /// no name is a positive number.
         /// </summary>
         private static string GetLastBuild(string[] builds)
         {
@@ -97,7 +98,7 @@ namespace ReadmeCreator
                     }
                 }
             }
-            return Path.GetFileName(builds[index]);
+            return index == -1 ? null : Path.GetFileName(builds[index]);
         }
 
         private static string GetBuildPath(string project, string build)

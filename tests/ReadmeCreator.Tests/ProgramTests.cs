@@ -65,18 +65,21 @@ namespace ReadmeCreator.Tests
         }
 
         [Fact]
-        public void PicksTheBuildByNumberMarksAFailureAndNamesAProjectWithoutBuilds()
+        public void PicksTheBuildByNumberMarksAFailureAndNamesProjectsWithoutNumberedBuilds()
         {
             AddBuild("beta", "9", "ccc333", "main", "BUILD SUCCESSFUL");
             AddBuild("beta", "10", "ddd444", "dev", "BUILD FAILED\nbuild successful");
             Directory.CreateDirectory(Path.Combine(_root, "beta", "tmp"));
             Directory.CreateDirectory(Path.Combine(_root, "gamma"));
+            Directory.CreateDirectory(Path.Combine(_root, "delta", "tmp"));
+            Directory.CreateDirectory(Path.Combine(_root, "delta", "0"));
 
             string readme = Run();
 
             Assert.Contains("### Build 10 :x:", readme);
             Assert.DoesNotContain("Build 9", readme);
             Assert.Contains("# gamma" + Environment.NewLine + "There is no builds for this project.", readme);
+            Assert.Contains("# delta" + Environment.NewLine + "There is no builds for this project.", readme);
         }
     }
 }
