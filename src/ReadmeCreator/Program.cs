@@ -62,7 +62,7 @@ namespace ReadmeCreator
         {
             string isSuccessful = IsBuildSuccessful(project, build) ? _successmark : _failmark;
             var stringBuilder = new StringBuilder();
-            stringBuilder = stringBuilder.AppendLine("### Build " + build + " " + isSuccessful + "\n");
+            stringBuilder = stringBuilder.AppendLine(_buildHeader + "Build " + build + " " + isSuccessful + "\n");
             string infoPath = GetBuildPath(project, build) + "info";
             // The info file is read by position: line 0 is the commit id and line 1 is the branch.
             string[] buildInfo = File.ReadAllLines(infoPath);
