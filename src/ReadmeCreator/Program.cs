@@ -60,9 +60,9 @@ namespace ReadmeCreator
 
         private static string CreateBuildEntry(string project, string build)
         {
-            string isSuccessful = IsBuildSuccessful(project, build) ? _successmark : _failmark;
+            string statusMark = IsBuildSuccessful(project, build) ? _successmark : _failmark;
             var stringBuilder = new StringBuilder();
-            stringBuilder = stringBuilder.AppendLine(_buildHeader + "Build " + build + " " + isSuccessful + "\n");
+            stringBuilder = stringBuilder.AppendLine(_buildHeader + "Build " + build + " " + statusMark + "\n");
             string infoPath = GetBuildPath(project, build) + "info";
             // The info file is read by position: line 0 is the commit id and line 1 is the branch.
             string[] buildInfo = File.ReadAllLines(infoPath);
